@@ -1,0 +1,10 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+
+#Region " Windows フォーム デザイナで生成されたコード "
+
+#End Region
+
+
+End Class

@@ -1,0 +1,223 @@
+Option Strict On
+Option Explicit On
+
+Imports System.Xml
+
+Public Class frmSyukuJitsu
+
+	Private Sub frmSyukuJitsu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+		On Error Resume Next
+		Call ListView()
+	End Sub
+
+	Private Sub ListView()
+
+		' Any error, such as a missing or unreadable file, ends the load quietly, leaving the list
+		' empty or partly filled.
+		On Error GoTo L1
+
+		Dim strRecord As String
+		Dim pintCnt As Integer
+		Dim tmpList As New ArrayList
+		Dim fldList As New ArrayList
+
+		Me.lstSykuJitsu.Items.Clear()
+		Dim strFileName As String = GetAppPath() & "\SyukuJitsu.xml"
+		' DeleteData works on this object, so the list and the data it deletes from come from the
+		' same load.
+		pxmlSyukuJitsu = New clsSyukuJitsu(strFileName)
+
+		For pintCnt = 0 To pxmlSyukuJitsu.pintCnt - 1
+
+			strRecord = pxmlSyukuJitsu.pstrTsuki(pintCnt) & _
+						pxmlSyukuJitsu.pstrHiType(pintCnt) & _
+						pxmlSyukuJitsu.pstrHi(pintCnt) & _
+						pxmlSyukuJitsu.pstrName(pintCnt)
+
+			tmpList.Add(strRecord)
+
+		Next pintCnt
+
+		tmpList.Sort()
+
+		For Each strRecord In tmpList
+
+			'候補に含まない場合
+			If Not fldList.Contains(Mid(strRecord, 7)) Then
+				fldList.Add(Mid(strRecord, 7))
+			End If
+
+		Next
+
+		For Each strRecord In fldList
+
+			lstSykuJitsu.Items.Add(strRecord)
+
+		Next
+
+		If Me.lstSykuJitsu.Items.Count > 0 Then
+			lstSykuJitsu.SelectedIndex = 0
+		End If
+
+L0:
+		tmpList = Nothing
+		strFileName = Nothing
+
+		Exit Sub
+L1:
+		Resume L0
+	End Sub
+
+	Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+		On Error Resume Next
+		Me.Close()
+
+	End Sub
+
+	Private Sub frmSyukuJitsu_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
+		On Error Resume Next
+		pxmlSyukuJitsu = Nothing
+	End Sub
+
+	Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+		On Error Resume Next
+
+		Dim childForm As New frmSyukuJitsuEdit
+		If Me.lstSykuJitsu.SelectedIndex < 0 Then
+			MsgBox("編集する祝日の行を選択してください。", MsgBoxStyle.Information)
+			Exit Sub
+		End If
+
+		' The edit form receives the selected name and the mode through these shared values, so
+		' they are set before ShowDialog.
+		pstrSelectSyukuJitsu = CStr(Me.lstSykuJitsu.Items.Item(Me.lstSykuJitsu.SelectedIndex))
+		pintSyukuJitsuEditMode = 1
+
+		childForm.ShowDialog()
+
+		Call ListView()
+
+		childForm = Nothing
+
+	End Sub
+
+	Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+		On Error Resume Next
+
+		Dim childForm As New frmSyukuJitsuEdit
+
+		pstrSelectSyukuJitsu = ""
+		pintSyukuJitsuEditMode = 2
+
+		childForm.ShowDialog()
+
+
+		Call ListView()
+
+		childForm = Nothing
+	End Sub
+
+	Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+
+		On Error Resume Next
+
+		If Me.lstSykuJitsu.SelectedIndex < 0 Then
+			MsgBox("削除する祝日の行を選択してください。", MsgBoxStyle.Information)
+			Exit Sub
+		End If
+
+		Dim strRecord As String = CStr(Me.lstSykuJitsu.Items.Item(Me.lstSykuJitsu.SelectedIndex))
+
+		If DeleteData(strRecord) = False Then
+			MsgBox("削除できませんでした。", MsgBoxStyle.Critical)
+			Exit Sub
+		End If
+
+		Call ListView()
+
+
+	End Sub
+
+	Private Function DeleteData(ByVal strSyukiJitsu As String) As Boolean
+		On Error GoTo L1
+
+		' If every record is removed, the arrays still hold one empty slot; pintCnt of 0 is what
+		' marks them as empty.
+		Dim strARR1(0) As String
+		Dim strARR2(0) As String
+		Dim strARR3(0) As String
+		Dim strARR4(0) As String
+		Dim strARR5(0) As String
+		Dim strARR6(0) As String
+
+		Dim pintCnt As Integer
+
+		Dim intCnt2 As Integer
+		intCnt2 = 0
+
+		For pintCnt = 0 To pxmlSyukuJitsu.pintCnt - 1
+			' Parsed as (name = target) = False, so every record whose name differs is kept and
+			' all records with the selected name are dropped.
+			If pxmlSyukuJitsu.pstrName(pintCnt) = strSyukiJitsu = False Then
+
+				ReDim Preserve strARR1(intCnt2)
+				ReDim Preserve strARR2(intCnt2)
+				ReDim Preserve strARR3(intCnt2)
+				ReDim Preserve strARR4(intCnt2)
+				ReDim Preserve strARR5(intCnt2)
+				ReDim Preserve strARR6(intCnt2)
+
+				strARR1(intCnt2) = pxmlSyukuJitsu.pstrName(pintCnt)
+				strARR2(intCnt2) = pxmlSyukuJitsu.pstrNenFrom(pintCnt)
+				strARR3(intCnt2) = pxmlSyukuJitsu.pstrNenTo(pintCnt)
+				strARR4(intCnt2) = pxmlSyukuJitsu.pstrTsuki(pintCnt)
+				strARR5(intCnt2) = pxmlSyukuJitsu.pstrHi(pintCnt)
+				strARR6(intCnt2) = pxmlSyukuJitsu.pstrHiType(pintCnt)
+
+				intCnt2 = intCnt2 + 1
+			End If
+
+		Next pintCnt
+		' 件数
+		pxmlSyukuJitsu.pintCnt = intCnt2
+		' 祝日配列
+		pxmlSyukuJitsu.pstrName = strARR1
+		pxmlSyukuJitsu.pstrNenFrom = strARR2
+		pxmlSyukuJitsu.pstrNenTo = strARR3
+		pxmlSyukuJitsu.pstrTsuki = strARR4
+		pxmlSyukuJitsu.pstrHi = strARR5
+		pxmlSyukuJitsu.pstrHiType = strARR6
+
+		'XMLファイル保存
+		pxmlSyukuJitsu.WriteXml()
+
+		' Reached only if WriteXml did not raise; any error jumps to L1 and the function returns
+		' False.
+		DeleteData = True
+
+L0:
+		Exit Function
+L1:
+		Resume L0
+	End Function 'deleteData
+
+End Class
+
+Friend Class ListViewItemComparer
+	Implements IComparer
+
+	Private col As Integer
+
+	Public Sub New()
+		col = 0
+	End Sub
+
+	Public Sub New(ByVal column As Integer)
+		col = column
+	End Sub
+
+	Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements IComparer.Compare
+		Return [String].Compare(CType(x, ListViewItem).SubItems(col).Text, CType(y, ListViewItem).SubItems(col).Text)
+	End Function
+
+End Class
