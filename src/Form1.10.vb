@@ -643,6 +643,7 @@ ErrHandler:
 
         frmDlg.ShowDialog()
 
+        frmDlg.Dispose()
         frmDlg = Nothing
 
     End Sub

@@ -76,7 +76,7 @@ L1:
 
 	Private Sub frmSyukuJitsu_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Closed
 		On Error Resume Next
-		pxmlSyukuJitsu = Nothing
+		pxmlSyukuJitsu = New clsSyukuJitsu(GetAppPath() & "\SyukuJitsu.xml")
 	End Sub
 
 	Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
@@ -97,6 +97,7 @@ L1:
 
 		Call ListView()
 
+		childForm.Dispose()
 		childForm = Nothing
 
 	End Sub
@@ -114,6 +115,7 @@ L1:
 
 		Call ListView()
 
+		childForm.Dispose()
 		childForm = Nothing
 	End Sub
 
