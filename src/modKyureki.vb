@@ -8,9 +8,9 @@ Module modKyureki
     Private Const JST_OFFSET As Double = 9.0 / 24.0         ' 日本標準時の時差（日）
     Private Const JD_J2000 As Double = 2451545.0            ' 2000年1月1日12時（TT）のユリウス日
 
-    Private ReadOnly pstrRokki() As String = {"大安", "赤口", "先勝", "友引", "先負", "仏滅"}
-    Private ReadOnly pstrJikkan() As String = {"甲", "乙", "丙", "丁", "戊", "己", "庚", "辛", "壬", "癸"}
-    Private ReadOnly pstrJunishi() As String = {"子", "丑", "寅", "卯", "辰", "巳", "午", "未", "申", "酉", "戌", "亥"}
+    Private ReadOnly strRokkiName() As String = {"大安", "赤口", "先勝", "友引", "先負", "仏滅"}
+    Private ReadOnly strJikkan() As String = {"甲", "乙", "丙", "丁", "戊", "己", "庚", "辛", "壬", "癸"}
+    Private ReadOnly strJunishi() As String = {"子", "丑", "寅", "卯", "辰", "巳", "午", "未", "申", "酉", "戌", "亥"}
 
     '************************************************************************
     '西暦日付（yyyy/MM/dd）から旧暦日付（yyyy/MM/dd）と六曜を返す
@@ -67,7 +67,7 @@ Module modKyureki
         intHi = intDay - GetSakuDay(intSakuNow) + 1
 
         strKyureki = intNen.ToString("0000") & "/" & intTsuki.ToString("00") & "/" & intHi.ToString("00")
-        strRokki = pstrRokki((intTsuki + intHi) Mod 6)
+        strRokki = strRokkiName((intTsuki + intHi) Mod 6)
 
         Kyureki = True
 
@@ -100,14 +100,13 @@ ErrHandler:
     End Function
 
     '************************************************************************
-    '干支番号から干支名を返す（60以上は60で割った余り）
+    '干支番号から干支名を返す（60以上も十干・十二支の周期で求まる）
     Public Function KanshiName(ByVal intKanshi As Integer) As String
         On Error GoTo ErrHandler
 
         KanshiName = ""
 
-        intKanshi = intKanshi Mod 60
-        KanshiName = pstrJikkan(intKanshi Mod 10) & pstrJunishi(intKanshi Mod 12)
+        KanshiName = strJikkan(intKanshi Mod 10) & strJunishi(intKanshi Mod 12)
 
 ErrFinally:
         Exit Function
