@@ -103,6 +103,7 @@ ErrHandler:
         Dim intTsuki As Integer
         Dim intKanshi As Integer
         Dim intHiOffset As Integer
+        Dim intNo As Integer
         Dim strDate As String
         Dim objSeireki As Label
         Dim objKanshi As Label
@@ -159,6 +160,35 @@ ErrHandler:
 
         ' 月の件数
         intCntMax = Date.DaysInMonth(intNen, intTsuki)
+
+        ' 前回表示の消去
+        For intNo = 1 To 42
+            If GetLabelControlNo(intNo, _
+                    objSeireki, _
+                    objKanshi, _
+                    objKyusei, _
+                    objRokki, _
+                    objKyureki, _
+                    objGyoji) = False Then
+                Exit Function
+            End If
+
+            objSeireki.Text = ""
+            objKyureki.Text = ""
+            objKanshi.Text = ""
+            objRokki.Text = ""
+            objGyoji.Text = ""
+
+            ' 曜日の列の色に戻す
+            Select Case intNo Mod 7
+                Case 1
+                    objSeireki.ForeColor = Me.lblSun.ForeColor
+                Case 0
+                    objSeireki.ForeColor = Me.lblSat.ForeColor
+                Case Else
+                    objSeireki.ForeColor = System.Drawing.SystemColors.ControlText
+            End Select
+        Next
 
         ' ラベル表示
         For intDay = 1 To intCntMax

@@ -65,6 +65,30 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub Calendar_AfterAnotherMonth_ClearsEarlierCellsAndHolidayColour()
+        Dim frmMain As Form1 = ShowMain()
+
+        ' 2024年1月（31日は32番目のマス、元日・成人の日は2・9番目）の次に4月（30日まで）
+        DrawMonth(frmMain, 2024, 1)
+        DrawMonth(frmMain, 2024, 4)
+        For Each strKind As String In {"lblSeireki", "lblKyureki", "lblKanshi", "lblRokki", "lblGyoji"}
+            Assert.Equal("", Cell(frmMain, strKind, 32).Text)
+        Next
+        Assert.NotEqual(frmMain.lblSun.ForeColor, Cell(frmMain, "lblSeireki", 2).ForeColor)
+        Assert.NotEqual(frmMain.lblSun.ForeColor, Cell(frmMain, "lblSeireki", 9).ForeColor)
+        Assert.Equal(frmMain.lblSun.ForeColor, Cell(frmMain, "lblSeireki", 8).ForeColor)
+
+        ' 2024年2月1日は5番目のマス
+        DrawMonth(frmMain, 2024, 2)
+        For intNo As Integer = 2 To 4
+            For Each strKind As String In {"lblSeireki", "lblKyureki", "lblKanshi", "lblRokki", "lblGyoji"}
+                Assert.Equal("", Cell(frmMain, strKind, intNo).Text)
+            Next
+        Next
+        Assert.Equal("01/01", Cell(frmMain, "lblKyureki", 14).Text)
+    End Sub
+
+    <Fact>
     Public Sub Calendar_WithoutYearOrMonth_GivesMessageAndDrawsNothing()
         Dim frmMain As Form1 = ShowMain()
 
