@@ -70,11 +70,12 @@ ErrHandler:
             Me.cmbMonth.Focus()
             MsgBox("月を入力して下さい。", MsgBoxStyle.Information, Me.Text)
         Else
-            If MakeCalendar(Me.cmbYear.Text, Me.cmbMonth.Text) = False Then
-            End If
-
             Me.Enabled = False
             Me.Cursor = Cursors.WaitCursor
+
+            If MakeCalendar(Me.cmbYear.Text, Me.cmbMonth.Text) = False Then
+                MsgBox("カレンダーの表示に失敗しました。", MsgBoxStyle.Critical, Me.Text)
+            End If
         End If
 
 ErrFinally:

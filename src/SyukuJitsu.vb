@@ -191,10 +191,13 @@ L1:
 		pxmlSyukuJitsu.pstrHiType = strARR6
 
 		'XMLファイル保存
-		pxmlSyukuJitsu.WriteXml()
+		If pxmlSyukuJitsu.WriteXml() = False Then
+			Call pxmlSyukuJitsu.ReadXml()
+			GoTo L0
+		End If
 
-		' Reached only if WriteXml did not raise; any error jumps to L1 and the function returns
-		' False.
+		' Reached only if WriteXml saved the file. A failed save reads the data back from the file
+		' and any error jumps to L1; both return False.
 		DeleteData = True
 
 L0:

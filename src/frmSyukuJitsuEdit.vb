@@ -347,6 +347,7 @@ Public Class frmSyukuJitsuEdit
         On Error Resume Next
 
         Dim intIndex As Integer
+        Dim intNo As Integer
 
         ' 削除の確認
         If MsgBox("選択行を削除します。よろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.Question + MsgBoxStyle.DefaultButton2) = MsgBoxResult.No Then
@@ -358,7 +359,7 @@ Public Class frmSyukuJitsuEdit
 
         ' 削除する前に次に選択する行のINDEXを取得
         ' このINDEXは最終行（新しい行の追加...）にはならない
-        If intIndex > 1 Then
+        If intIndex > 0 Then
             ' 最終行ではないので１つ前の行を選択
             intIndex -= 1
         End If
@@ -368,6 +369,10 @@ Public Class frmSyukuJitsuEdit
 
             ' 削除の実行
             .Remove()
+            ' ソート用のキーを１から振り直す
+            For intNo = 0 To lstSyukuJitsu.Items.Count - 1
+                lstSyukuJitsu.Items(intNo).SubItems(4).Text = CStr(intNo + 1)
+            Next intNo
             ' 再設定した行を選択
             lstSyukuJitsu.Items(intIndex).Selected = True
 
@@ -978,9 +983,9 @@ Err_Handle:
             If intIndex <> 0 Then
                 ' 表示データの入れ替え
                 ' ソート用のキーを入れ替える
-                lstSyukuJitsu.Items(intIndex - 1).SubItems(4).Text = CStr(intIndex)
+                lstSyukuJitsu.Items(intIndex - 1).SubItems(4).Text = CStr(intIndex + 1)
                 ' Without a new sort the keys change but the rows stay where they are on screen.
-                lstSyukuJitsu.Items(intIndex).SubItems(4).Text = CStr(intIndex - 1)
+                lstSyukuJitsu.Items(intIndex).SubItems(4).Text = CStr(intIndex)
 
                 '表示の並び替え
                 lstSyukuJitsu.ListViewItemSorter = New ListViewItemComparer(4)
@@ -1020,8 +1025,8 @@ Err_Handle:
 
         ' 表示データの入れ替え
         ' ソート用のキーを入れ替える
-        lstSyukuJitsu.Items(intIndex + 1).SubItems(4).Text = CStr(intIndex)
-        lstSyukuJitsu.Items(intIndex).SubItems(4).Text = CStr(intIndex + 1)
+        lstSyukuJitsu.Items(intIndex + 1).SubItems(4).Text = CStr(intIndex + 1)
+        lstSyukuJitsu.Items(intIndex).SubItems(4).Text = CStr(intIndex + 2)
 
         '表示の並び替え
         lstSyukuJitsu.ListViewItemSorter = New ListViewItemComparer(4)
@@ -1182,8 +1187,8 @@ Err_Handle:
             Next intIndex
         End If
 
-        ' The shared arrays are replaced before WriteXml runs, so they hold the new data whether
-        ' or not the write succeeds.
+        ' The shared arrays are replaced before WriteXml runs, because it writes them out. If the
+        ' write fails they are read back from the file and UpdateData returns False.
         pxmlSyukuJitsu.pintCnt = intCnt
         pxmlSyukuJitsu.pstrName = strName
         pxmlSyukuJitsu.pstrNenFrom = strNenFrom
@@ -1192,8 +1197,10 @@ Err_Handle:
         pxmlSyukuJitsu.pstrHi = strHi
         pxmlSyukuJitsu.pstrHiType = strHiType
 
-        ' An error raised here goes to Err_Handle and UpdateData returns False.
-        Call pxmlSyukuJitsu.WriteXml()
+        If pxmlSyukuJitsu.WriteXml() = False Then
+            Call pxmlSyukuJitsu.ReadXml()
+            GoTo Exit_Handle
+        End If
 
         ' 戻り値のセット
         UpdateData = True

@@ -186,4 +186,60 @@ Public Class SyukuJitsuTests
         Assert.Equal(22, FileRules().Count)
     End Sub
 
+    ' 編集画面の行（表示順）とソート用のキー
+    Private Function RowsAndKeys(ByVal frmEdit As frmSyukuJitsuEdit) As List(Of String)
+        Return frmEdit.lstSyukuJitsu.Items.Cast(Of ListViewItem)().Select(Function(itm) itm.Text & " " & itm.SubItems(4).Text).ToList()
+    End Function
+
+    <Fact>
+    Public Sub Edit_UpAndDown_KeepSortKeysInScreenOrder()
+        Dim frmMain As Form1 = ShowMain()
+        Dim lstAfterUp As List(Of String) = Nothing
+        Dim lstAfterDown As List(Of String) = Nothing
+
+        InSyukuJitsu(frmMain, Sub(frmList)
+                                  EditHoliday(frmList, "天皇誕生日", Sub(frmEdit)
+                                                                       SelectRow(frmEdit, 2)
+                                                                       frmEdit.btnUp.PerformClick()
+                                                                       lstAfterUp = RowsAndKeys(frmEdit)
+                                                                       SelectRow(frmEdit, 0)
+                                                                       frmEdit.btnDown.PerformClick()
+                                                                       lstAfterDown = RowsAndKeys(frmEdit)
+                                                                       frmEdit.btnCancel.PerformClick()
+                                                                   End Sub)
+                              End Sub)
+
+        Assert.Equal({"19491988042900 1", "20209999022300 2", "19892018122300 3", "00009999000000 4"}, lstAfterUp)
+        Assert.Equal({"20209999022300 1", "19491988042900 2", "19892018122300 3", "00009999000000 4"}, lstAfterDown)
+    End Sub
+
+    <Fact>
+    Public Sub Save_WhenFileCannotBeWritten_SaysSo()
+        Dim frmMain As Form1 = ShowMain()
+        Dim lstNames As List(Of String) = Nothing
+        Dim lstBefore As List(Of String) = FileRules()
+
+        InSyukuJitsu(frmMain, Sub(frmList)
+                                  ' 保存先をフォルダにして書けなくする
+                                  System.IO.File.Move(strXmlPath, strXmlPath & ".bak")
+                                  System.IO.Directory.CreateDirectory(strXmlPath)
+                                  frmList.lstSykuJitsu.SelectedItem = "海の日"
+                                  OnMessage()
+                                  frmList.btnDelete.PerformClick()
+                                  lstNames = Names(frmList)
+                                  EditHoliday(frmList, "元日", Sub(frmEdit)
+                                                                 frmEdit.txtName.Text = "元旦"
+                                                                 OnMessage()
+                                                                 frmEdit.btnUpdate.PerformClick()
+                                                                 frmEdit.btnCancel.PerformClick()
+                                                             End Sub)
+                                  System.IO.Directory.Delete(strXmlPath)
+                                  System.IO.File.Move(strXmlPath & ".bak", strXmlPath)
+                              End Sub)
+
+        Assert.Equal({"削除できませんでした。", "祝日設定ファイルの更新に失敗しました。"}, lstMessages)
+        Assert.Contains("海の日", lstNames)
+        Assert.Equal(lstBefore, FileRules())
+    End Sub
+
 End Class
