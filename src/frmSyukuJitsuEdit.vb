@@ -59,7 +59,7 @@ Public Class frmSyukuJitsuEdit
         intKey = Asc(e.KeyChar)
 
         ' 入力されたキーが数字以外なら処理を行わない
-        If KeyDownCtl(0, intKey) = 0 Then
+        If KeyDownCtl(KEYCTL_NUM, intKey) = 0 Then
             e.Handled = True
         End If
 
@@ -114,7 +114,7 @@ Public Class frmSyukuJitsuEdit
         intKey = Asc(e.KeyChar)
 
         ' 入力されたキーが数字以外なら処理を行わない
-        If KeyDownCtl(0, intKey) = 0 Then
+        If KeyDownCtl(KEYCTL_NUM, intKey) = 0 Then
             e.Handled = True
         End If
 
@@ -160,7 +160,7 @@ Public Class frmSyukuJitsuEdit
         intKey = Asc(e.KeyChar)
 
         ' 入力されたキーが数字以外なら処理を行わない
-        If KeyDownCtl(0, intKey) = 0 Then
+        If KeyDownCtl(KEYCTL_NUM, intKey) = 0 Then
             e.Handled = True
         End If
     End Sub
@@ -212,7 +212,7 @@ Public Class frmSyukuJitsuEdit
         intKey = Asc(e.KeyChar)
 
         ' 入力されたキーが数字以外なら処理を行わない
-        If KeyDownCtl(0, intKey) = 0 Then
+        If KeyDownCtl(KEYCTL_NUM, intKey) = 0 Then
             e.Handled = True
         End If
     End Sub
