@@ -17,7 +17,7 @@ Public Class frmSyukuJitsu
 		On Error GoTo L1
 
 		Dim strRecord As String
-		Dim pintCnt As Integer
+		Dim intNo As Integer
 		Dim tmpList As New ArrayList
 		Dim fldList As New ArrayList
 
@@ -27,16 +27,16 @@ Public Class frmSyukuJitsu
 		' same load.
 		pxmlSyukuJitsu = New clsSyukuJitsu(strFileName)
 
-		For pintCnt = 0 To pxmlSyukuJitsu.pintCnt - 1
+		For intNo = 0 To pxmlSyukuJitsu.pintCnt - 1
 
-			strRecord = pxmlSyukuJitsu.pstrTsuki(pintCnt) & _
-						pxmlSyukuJitsu.pstrHiType(pintCnt) & _
-						pxmlSyukuJitsu.pstrHi(pintCnt) & _
-						pxmlSyukuJitsu.pstrName(pintCnt)
+			strRecord = pxmlSyukuJitsu.pstrTsuki(intNo) & _
+						pxmlSyukuJitsu.pstrHiType(intNo) & _
+						pxmlSyukuJitsu.pstrHi(intNo) & _
+						pxmlSyukuJitsu.pstrName(intNo)
 
 			tmpList.Add(strRecord)
 
-		Next pintCnt
+		Next intNo
 
 		tmpList.Sort()
 
@@ -145,50 +145,50 @@ L1:
 
 		' If every record is removed, the arrays still hold one empty slot; pintCnt of 0 is what
 		' marks them as empty.
-		Dim strARR1(0) As String
-		Dim strARR2(0) As String
-		Dim strARR3(0) As String
-		Dim strARR4(0) As String
-		Dim strARR5(0) As String
-		Dim strARR6(0) As String
+		Dim strName(0) As String
+		Dim strNenFrom(0) As String
+		Dim strNenTo(0) As String
+		Dim strTsuki(0) As String
+		Dim strHi(0) As String
+		Dim strHiType(0) As String
 
-		Dim pintCnt As Integer
+		Dim intNo As Integer
 
-		Dim intCnt2 As Integer
-		intCnt2 = 0
+		Dim intCnt As Integer
+		intCnt = 0
 
-		For pintCnt = 0 To pxmlSyukuJitsu.pintCnt - 1
+		For intNo = 0 To pxmlSyukuJitsu.pintCnt - 1
 			' Parsed as (name = target) = False, so every record whose name differs is kept and
 			' all records with the selected name are dropped.
-			If pxmlSyukuJitsu.pstrName(pintCnt) = strSyukiJitsu = False Then
+			If pxmlSyukuJitsu.pstrName(intNo) = strSyukiJitsu = False Then
 
-				ReDim Preserve strARR1(intCnt2)
-				ReDim Preserve strARR2(intCnt2)
-				ReDim Preserve strARR3(intCnt2)
-				ReDim Preserve strARR4(intCnt2)
-				ReDim Preserve strARR5(intCnt2)
-				ReDim Preserve strARR6(intCnt2)
+				ReDim Preserve strName(intCnt)
+				ReDim Preserve strNenFrom(intCnt)
+				ReDim Preserve strNenTo(intCnt)
+				ReDim Preserve strTsuki(intCnt)
+				ReDim Preserve strHi(intCnt)
+				ReDim Preserve strHiType(intCnt)
 
-				strARR1(intCnt2) = pxmlSyukuJitsu.pstrName(pintCnt)
-				strARR2(intCnt2) = pxmlSyukuJitsu.pstrNenFrom(pintCnt)
-				strARR3(intCnt2) = pxmlSyukuJitsu.pstrNenTo(pintCnt)
-				strARR4(intCnt2) = pxmlSyukuJitsu.pstrTsuki(pintCnt)
-				strARR5(intCnt2) = pxmlSyukuJitsu.pstrHi(pintCnt)
-				strARR6(intCnt2) = pxmlSyukuJitsu.pstrHiType(pintCnt)
+				strName(intCnt) = pxmlSyukuJitsu.pstrName(intNo)
+				strNenFrom(intCnt) = pxmlSyukuJitsu.pstrNenFrom(intNo)
+				strNenTo(intCnt) = pxmlSyukuJitsu.pstrNenTo(intNo)
+				strTsuki(intCnt) = pxmlSyukuJitsu.pstrTsuki(intNo)
+				strHi(intCnt) = pxmlSyukuJitsu.pstrHi(intNo)
+				strHiType(intCnt) = pxmlSyukuJitsu.pstrHiType(intNo)
 
-				intCnt2 = intCnt2 + 1
+				intCnt = intCnt + 1
 			End If
 
-		Next pintCnt
+		Next intNo
 		' 件数
-		pxmlSyukuJitsu.pintCnt = intCnt2
+		pxmlSyukuJitsu.pintCnt = intCnt
 		' 祝日配列
-		pxmlSyukuJitsu.pstrName = strARR1
-		pxmlSyukuJitsu.pstrNenFrom = strARR2
-		pxmlSyukuJitsu.pstrNenTo = strARR3
-		pxmlSyukuJitsu.pstrTsuki = strARR4
-		pxmlSyukuJitsu.pstrHi = strARR5
-		pxmlSyukuJitsu.pstrHiType = strARR6
+		pxmlSyukuJitsu.pstrName = strName
+		pxmlSyukuJitsu.pstrNenFrom = strNenFrom
+		pxmlSyukuJitsu.pstrNenTo = strNenTo
+		pxmlSyukuJitsu.pstrTsuki = strTsuki
+		pxmlSyukuJitsu.pstrHi = strHi
+		pxmlSyukuJitsu.pstrHiType = strHiType
 
 		'XMLファイル保存
 		If pxmlSyukuJitsu.WriteXml() = False Then
